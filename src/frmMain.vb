@@ -82,9 +82,13 @@ Public Class frmMain
         KolvPolotn = Math.Round((Perimetr / CDec(txtWidthPaper.Text))) + 1
 
         ' Strips cut from one roll, rounded to nearest. If this rounds to 0, for example a roll
-        ' shorter than half a strip, the division below throws DivideByZeroException. Example:
+        ' shorter than half a strip, the user is told and nothing is computed. Example:
         ' 10.05 / 3.24 = 3.10, so 3.
         KolvPolotn_1 = Math.Round((CDec(txtLongPaper.Text) / RaschDlinaPolotna))
+        If KolvPolotn_1 = 0 Then
+            MessageBox.Show("Рулон короче полотна: проверьте поле 'Длина рулона'")
+            Exit Sub
+        End If
 
         ' Rounded to nearest, not up, so a partly needed roll can be dropped. Example: 27 / 3 = 9
         ' rolls, while 27 / 4 = 6.75 gives 7.
