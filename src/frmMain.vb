@@ -49,11 +49,6 @@ Public Class frmMain
             Exit Sub
         End If
 
-        If Not IsNumeric(txtRapport.Text) Then
-            MessageBox.Show("Введите число в поле 'Шаг орнамента'")
-            Exit Sub
-        End If
-
         'Запас на резку
         If Not IsNumeric(txtSource.Text) Then
             MessageBox.Show("Введите число в поле 'Запас на резку'")
