@@ -74,12 +74,12 @@ Public Class frmMain
         ' rounds halves to even, so 26.5 gives 26, not 27. Example: 14 / 0.53 = 26.4, rounded to
         ' 26, plus 1 is 27. A zero roll width passes IsNumeric and throws DivideByZeroException
         ' here.
-        KolvPolotn = Math.Round((Perimetr / CDec(txtWidthPaper.Text))) + 1
+        KolvPolotn = Math.Round(Perimetr / CDec(txtWidthPaper.Text)) + 1
 
         ' Strips cut from one roll, rounded to nearest. If this rounds to 0, for example a roll
         ' shorter than half a strip, the user is told and nothing is computed. Example:
         ' 10.05 / 3.24 = 3.10, so 3.
-        KolvPolotn_1 = Math.Round((CDec(txtLongPaper.Text) / RaschDlinaPolotna))
+        KolvPolotn_1 = Math.Round(CDec(txtLongPaper.Text) / RaschDlinaPolotna)
         If KolvPolotn_1 = 0 Then
             MessageBox.Show("Рулон короче полотна: проверьте поле 'Длина рулона'")
             Exit Sub
@@ -143,7 +143,7 @@ Public Class frmMain
 
         ' Floor area divided by tile area, rounded to nearest, with no reserve added. Example: 4 *
         ' 3 = 12 and 0.3 * 0.3 = 0.09, so 133.33 gives 133. All sizes must be in the same unit.
-        lblPrintRes_2.Text = "Количество: " & Math.Round((((CDec(txtLong_2.Text) * CDec(txtWidth_2.Text)) / (CDec(txtLong_Kafel.Text) * CDec(txtWidthKafel.Text))))) & " шт."
+        lblPrintRes_2.Text = "Количество: " & Math.Round((CDec(txtLong_2.Text) * CDec(txtWidth_2.Text)) / (CDec(txtLong_Kafel.Text) * CDec(txtWidthKafel.Text))) & " шт."
     End Sub
 
     
@@ -207,7 +207,7 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        txtHelp.Text = ("Данная программа предназначена для расчета необходимого количества обоев для оклейки стен, количества ")
+        txtHelp.Text = "Данная программа предназначена для расчета необходимого количества обоев для оклейки стен, количества "
         txtHelp.Text = txtHelp.Text & "напольного и настенного кафеля." & vbNewLine
         txtHelp.Text = txtHelp.Text & "Внимание! Данное програмное обеспечение (ПО) предназначено для примерного расчета количества обоев и кафеля. Так как все помещения отличаются друг от друга, точной формулы для вычисления количества быть не может. Разработчики данного ПО не несут ответсвенности за любые убитки и(или) недополученные прибыли связанные с использованием данного ПО." & vbNewLine
         txtHelp.Text = txtHelp.Text & "1. Расчет количества обоев" & vbNewLine
