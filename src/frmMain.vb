@@ -6,10 +6,10 @@ Public Class frmMain
     Dim Perimetr As Decimal
     Dim RaschDlinaPolotna As Decimal
     Dim KolvPolotn As Decimal
-    Dim KolvPolotn_1 As Decimal
+    Dim KolvPolotnVRulone As Decimal
     Dim KolvRulon As Decimal
     'Кафель 
-    Dim Result3 As Decimal
+    Dim KolvRyadov As Decimal
 
     Private Sub btnCalc_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc_1.Click
 
@@ -79,15 +79,15 @@ Public Class frmMain
         ' Strips cut from one roll, rounded to nearest. If this rounds to 0, for example a roll
         ' shorter than half a strip, the user is told and nothing is computed. Example:
         ' 10.05 / 3.24 = 3.10, so 3.
-        KolvPolotn_1 = Math.Round(CDec(txtLongPaper.Text) / RaschDlinaPolotna)
-        If KolvPolotn_1 = 0 Then
+        KolvPolotnVRulone = Math.Round(CDec(txtLongPaper.Text) / RaschDlinaPolotna)
+        If KolvPolotnVRulone = 0 Then
             MessageBox.Show("Рулон короче полотна: проверьте поле 'Длина рулона'")
             Exit Sub
         End If
 
         ' Rounded to nearest, not up, so a partly needed roll can be dropped. Example: 27 / 3 = 9
         ' rolls, while 27 / 4 = 6.75 gives 7.
-        KolvRulon = Math.Round(KolvPolotn / KolvPolotn_1)
+        KolvRulon = Math.Round(KolvPolotn / KolvPolotnVRulone)
         lblPrintRes_1.Text = "Необходимое количество рулонов равно " & KolvRulon & " . На сумму " & (KolvRulon * CDec(txtPricePaper.Text)) & " рублей."
 
     End Sub
@@ -198,10 +198,10 @@ Public Class frmMain
 
         ' Rows of tiles up the wall, rounded separately from the count above. Example: 2.5 / 0.2 =
         ' 12.5, which rounds to even, so 12 rows and 672 tiles.
-        Result3 = Math.Round(CDec(txtHeigth3.Text) / CDec(txtLongKafel2.Text))
+        KolvRyadov = Math.Round(CDec(txtHeigth3.Text) / CDec(txtLongKafel2.Text))
 
         lblPrintRes_3.Text = "Количество: " _
-            & (Result3 * Perimetr) & " шт."
+            & (KolvRyadov * Perimetr) & " шт."
 
     End Sub
 
